@@ -44,11 +44,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AboutMyAppToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMyAppToolStripMenuItem.Click
-        ' ShowDialog returns only once the about box is closed, so the two position lines below
-        ' run after it has gone.
-        Startup1.ShowDialog()
         Startup1.Top = Me.Top + 100
         Startup1.Left = Me.Left + (Me.Width - Startup1.Width) / 2
+        Startup1.ShowDialog()
     End Sub
     Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click
         ' A RichTextBox is not a TextBox, so at most one of the two branches runs for the focused
@@ -275,7 +273,7 @@ Partial Public Class Form1
     ''' This matches the Preferences menu handler, except that the main window is disabled before
     ''' Show. If positioning throws, the window therefore stays disabled.
     ''' </summary>
-    Private Sub ToolButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolButton1.Click
+    Private Sub ToolButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolButton1.Click, Label30.Click
         '================================================================== Preference form opening process 5
 
         Try

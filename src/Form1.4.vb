@@ -117,8 +117,8 @@ Partial Public Class Form1
 
         ElseIf CheckBox9.Checked = True And CheckBox10.Checked = True Then
 
-            ' The exit test accepts a first character that is not one of the digits 0 to 9 or is
-            ' an ASCII letter. If Source holds only digits, or Num1 is 0, this loop never ends.
+            ' The exit test accepts a first character that is not one of the digits 0 to 9 and is
+            ' an ASCII letter. If Source has no ASCII letter, or Num1 is 0, this loop never ends.
             Do
 
                 MastBuff = ShuffleString(Source)
@@ -135,7 +135,7 @@ Partial Public Class Form1
             Strings.Left(Strings.Left(MastBuff, Num1), 1) <> "6" And _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) <> "7" And _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) <> "8" And _
-            Strings.Left(Strings.Left(MastBuff, Num1), 1) <> "9") OrElse _
+            Strings.Left(Strings.Left(MastBuff, Num1), 1) <> "9") AndAlso _
             (Strings.Left(Strings.Left(MastBuff, Num1), 1) = "a" Or _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) = "b" Or _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) = "c" Or _
