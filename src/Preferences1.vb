@@ -46,16 +46,15 @@ Public Class Preferences1
         Me.Close()
     End Sub
 
-    Private Sub Preferences1_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        Form1.Enabled = True
-    End Sub
-
     ''' <summary>
-    ''' Form1's openers place the window at this position the next time.
+    ''' Enables Form1 again and records where the window was left, which Form1's openers use the
+    ''' next time. It is recorded here, not on each Move: Mono raises Move while Show and the
+    ''' openers place the window, which would record those places instead.
     ''' </summary>
-    Private Sub Preferences1_Move(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Move
+    Private Sub Preferences1_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         Form1.FormPLBox1.Text = Me.Left
         Form1.FormPTBox1.Text = Me.Top
+        Form1.Enabled = True
     End Sub
 
 End Class
