@@ -1,7 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Test helpers. StartForm1 starts Form1 behind its trial check: the default instance, which
+''' Test helpers. WithForm1 starts Form1 behind its trial check: the default instance, which
 ''' My.Application makes the main form and Preferences1, Startup1 and B02_Read refer to. Its Load
 ''' and FormClosed handlers end the program, so they are taken off, and the steps that Form1_Load
 ''' takes after the check run in their place. AppData points at a temporary folder of the tests'.
@@ -11,32 +11,25 @@ Module Behind
     Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
     Private UiThread As Threading.Thread
 
-    Public Function NewAppData() As String
-        Dim Temp As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(Temp, "config"))
-        IO.Directory.CreateDirectory(Temp)
-        Return Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
-    End Function
-
-    Public Function StartForm1() As eDiceDE.Form1
-        Dim f As eDiceDE.Form1 = Global.eDiceDE.My.MyProject.Forms.Form1
-        GetType(Form).GetEvent("Load").RemoveEventHandler(f, [Delegate].CreateDelegate(GetType(EventHandler), f, "Form1_Load"))
-        GetType(Form).GetEvent("FormClosed").RemoveEventHandler(f, [Delegate].CreateDelegate(GetType(FormClosedEventHandler), f, "Form1_FormClosed"))
-        AddHandler f.Load, AddressOf BehindTrialCheck
-        f.Show()
-        Pump(100)
-        Return f
-    End Function
-
     ''' <summary>
     ''' Runs Body on the UI thread with Form1 started in a new AppData folder, or in the one given
     ''' (the last one made), and disposes the form after.
     ''' </summary>
     Public Sub WithForm1(ByVal Body As Action(Of eDiceDE.Form1, String), Optional ByVal AppData As String = Nothing)
         OnUiThread(Sub()
-                       If AppData Is Nothing Then AppData = NewAppData()
-                       Dim f As eDiceDE.Form1 = StartForm1()
+                       If AppData Is Nothing Then
+                           Dim Temp As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+                           Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(Temp, "config"))
+                           IO.Directory.CreateDirectory(Temp)
+                           AppData = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+                       End If
+                       Dim f As eDiceDE.Form1 = Global.eDiceDE.My.MyProject.Forms.Form1
+                       GetType(Form).GetEvent("Load").RemoveEventHandler(f, [Delegate].CreateDelegate(GetType(EventHandler), f, "Form1_Load"))
+                       GetType(Form).GetEvent("FormClosed").RemoveEventHandler(f, [Delegate].CreateDelegate(GetType(FormClosedEventHandler), f, "Form1_FormClosed"))
+                       AddHandler f.Load, AddressOf BehindTrialCheck
                        Try
+                           f.Show()
+                           Pump(100)
                            Body(f, AppData)
                        Finally
                            f.Dispose()
@@ -65,6 +58,15 @@ Module Behind
         f.ComboBox2.SelectedIndex = 0
         f.RedoToolStripMenuItem.Enabled = False
     End Sub
+
+    ''' <summary>
+    ''' One setting's text in the settings file.
+    ''' </summary>
+    Public Function Setting(ByVal File As String, ByVal Name As String) As String
+        Dim XmlDoc As New Xml.XmlDocument
+        XmlDoc.Load(File)
+        Return XmlDoc.SelectSingleNode("Data/" & Name).InnerText
+    End Function
 
     ''' <summary>
     ''' Runs Body on the one thread that all the tests' windows live on, as the program has one UI

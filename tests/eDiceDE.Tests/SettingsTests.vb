@@ -1,11 +1,5 @@
 Public Class SettingsTests
 
-    Private Shared Function Setting(ByVal File As String, ByVal Name As String) As String
-        Dim XmlDoc As New Xml.XmlDocument
-        XmlDoc.Load(File)
-        Return XmlDoc.SelectSingleNode("Data/" & Name).InnerText
-    End Function
-
     <Fact>
     Public Sub FirstStartWritesTheDefaultsAndALaterStartReadsTheFileBack()
         Dim File As String = Nothing

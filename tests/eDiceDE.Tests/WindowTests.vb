@@ -3,44 +3,42 @@ Public Class WindowTests
     <Fact>
     Public Sub PreferencesSavesTheSettingsAndEnablesTheMainWindowAgain()
         WithForm1(Sub(f, AppData)
-                CallPrivate(f.Label30, "OnClick", EventArgs.Empty)
+            CallPrivate(f.Label30, "OnClick", EventArgs.Empty)
             Dim p As eDiceDE.Preferences1 = Global.eDiceDE.My.MyProject.Forms.Preferences1
-                Assert.True(p.Visible)
-                Assert.False(f.Enabled)
-                Assert.Equal(eDiceDE.B02_Read.set003, p.FolderBox1.Text)
+            Assert.True(p.Visible)
+            Assert.False(f.Enabled)
+            Assert.Equal(eDiceDE.B02_Read.set003, p.FolderBox1.Text)
 
-                p.WebCheckBox1.Checked = True
-                p.FolderBox1.Text = AppData
-                p.BlockCheckBox1.Checked = False
-                p.SaveButton1.PerformClick()
-                Assert.True(f.Enabled)
-            Dim XmlDoc As New Xml.XmlDocument
-                XmlDoc.Load(f.settingsxml0)
-                Assert.Equal("1", XmlDoc.SelectSingleNode("Data/set001").InnerText)
-                Assert.Equal(AppData, XmlDoc.SelectSingleNode("Data/set003").InnerText)
-                Assert.Equal("0", XmlDoc.SelectSingleNode("Data/set005").InnerText)
-                Assert.Equal("1", eDiceDE.B02_Read.set001)
-                Assert.Equal(AppData, eDiceDE.B02_Read.set003)
-                Assert.Equal("0", eDiceDE.B02_Read.set005)
+            p.WebCheckBox1.Checked = True
+            p.FolderBox1.Text = AppData
+            p.BlockCheckBox1.Checked = False
+            p.SaveButton1.PerformClick()
+            Assert.True(f.Enabled)
+            Assert.Equal("1", Setting(f.settingsxml0, "set001"))
+            Assert.Equal(AppData, Setting(f.settingsxml0, "set003"))
+            Assert.Equal("0", Setting(f.settingsxml0, "set005"))
+            Assert.Equal("1", eDiceDE.B02_Read.set001)
+            Assert.Equal(AppData, eDiceDE.B02_Read.set003)
+            Assert.Equal("0", eDiceDE.B02_Read.set005)
         End Sub)
     End Sub
 
     <Fact>
     Public Sub PreferencesOpensCentredThenWhereItWasLeft()
         WithForm1(Sub(f, AppData)
-                f.PreferencesToolStripMenuItem.PerformClick()
+            f.PreferencesToolStripMenuItem.PerformClick()
             Dim p As eDiceDE.Preferences1 = Global.eDiceDE.My.MyProject.Forms.Preferences1
-                Assert.Equal(f.Top, p.Top)
-                Assert.Equal(f.Left + CInt((f.Width - p.Width) / 2), p.Left)
-                Assert.False(f.Enabled)
-                p.Location = New Drawing.Point(50, 60)
-                p.CancelButton1.PerformClick()
-                Assert.True(f.Enabled)
+            Assert.Equal(f.Top, p.Top)
+            Assert.Equal(f.Left + CInt((f.Width - p.Width) / 2), p.Left)
+            Assert.False(f.Enabled)
+            p.Location = New Drawing.Point(50, 60)
+            p.CancelButton1.PerformClick()
+            Assert.True(f.Enabled)
 
-                f.ToolButton1.PerformClick()
-                p = Global.eDiceDE.My.MyProject.Forms.Preferences1
-                Assert.Equal(New Drawing.Point(50, 60), p.Location)
-                p.Close()
+            f.ToolButton1.PerformClick()
+            p = Global.eDiceDE.My.MyProject.Forms.Preferences1
+            Assert.Equal(New Drawing.Point(50, 60), p.Location)
+            p.Close()
         End Sub)
     End Sub
 
@@ -51,16 +49,16 @@ Public Class WindowTests
             Dim Place As Drawing.Point
             Dim Texts As String() = Nothing
             Dim Answer As Timer = OnDialog(Sub(Dialog)
-                                                   Box = Dialog
-                                                   Place = Box.Location
-                                                   Texts = {Box.TitleLabel1.Text, Box.VersionLabel1.Text, Box.CopyrightLabel1.Text, Box.DescriptionLabel1.Text}
-                                                   Box.OKButton1.PerformClick()
-                                               End Sub)
-                f.AboutMyAppToolStripMenuItem.PerformClick()
-                Answer.Dispose()
-                Assert.Equal({f.AppTitle, f.AppVersion, f.AppCopyright, f.AppDescription}, Texts)
-                Assert.Equal(New Drawing.Point(f.Left + CInt((f.Width - Box.Width) / 2), f.Top + 100), Place)
-                Assert.False(Box.Visible)
+                                               Box = Dialog
+                                               Place = Box.Location
+                                               Texts = {Box.TitleLabel1.Text, Box.VersionLabel1.Text, Box.CopyrightLabel1.Text, Box.DescriptionLabel1.Text}
+                                               Box.OKButton1.PerformClick()
+                                           End Sub)
+            f.AboutMyAppToolStripMenuItem.PerformClick()
+            Answer.Dispose()
+            Assert.Equal({f.AppTitle, f.AppVersion, f.AppCopyright, f.AppDescription}, Texts)
+            Assert.Equal(New Drawing.Point(f.Left + CInt((f.Width - Box.Width) / 2), f.Top + 100), Place)
+            Assert.False(Box.Visible)
         End Sub)
     End Sub
 
