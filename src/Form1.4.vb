@@ -32,14 +32,15 @@ Partial Public Class Form1
 
 
             ' Each retry reshuffles the whole of Source, and only the first character is tested.
-            ' If Source holds nothing but the digits 0 to 9, or Num1 is 0, this loop never ends.
+            ' A Source of nothing but the digits 0 to 9 keeps its first shuffle, as OptionT1 then
+            ' clears this option.
             Do
 
                 MastBuff = ShuffleString(Source)
 
                 rndBuffer = Strings.Left(MastBuff, Num1)
 
-            Loop Until _
+            Loop Until Not Source Like "*[!0-9]*" OrElse _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) <> "0" And _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) <> "1" And _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) <> "2" And _
@@ -54,14 +55,15 @@ Partial Public Class Form1
         ElseIf CheckBox9.Checked = False And CheckBox10.Checked = True Then
 
             ' Only the ASCII letters a to z and A to Z are accepted as the first character. If
-            ' Source has none of them, is empty, or Num1 is 0, this loop never ends.
+            ' Source has none of them, is empty, or Num1 is 0, the first shuffle is kept, as
+            ' OptionT1 and TestT1 then clear this option or the Test button.
             Do
 
                 MastBuff = ShuffleString(Source)
 
                 rndBuffer = Strings.Left(MastBuff, Num1)
 
-            Loop Until _
+            Loop Until Num1 < 1 OrElse Not Source Like "*[a-zA-Z]*" OrElse _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) = "a" Or _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) = "b" Or _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) = "c" Or _
@@ -118,14 +120,15 @@ Partial Public Class Form1
         ElseIf CheckBox9.Checked = True And CheckBox10.Checked = True Then
 
             ' The exit test accepts a first character that is not one of the digits 0 to 9 and is
-            ' an ASCII letter. If Source has no ASCII letter, or Num1 is 0, this loop never ends.
+            ' an ASCII letter. If Source has no ASCII letter, or Num1 is 0, the first shuffle is
+            ' kept, as above.
             Do
 
                 MastBuff = ShuffleString(Source)
 
                 rndBuffer = Strings.Left(MastBuff, Num1)
 
-            Loop Until _
+            Loop Until Num1 < 1 OrElse Not Source Like "*[a-zA-Z]*" OrElse _
             (Strings.Left(Strings.Left(MastBuff, Num1), 1) <> "0" And _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) <> "1" And _
             Strings.Left(Strings.Left(MastBuff, Num1), 1) <> "2" And _

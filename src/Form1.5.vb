@@ -405,17 +405,18 @@ Partial Public Class Form1
 		For j = 1 To Set1
 			tmp01 = ""
 			' Each pass calls xGen again until the result matches no item already in ListBox1, so
-			' the batch holds no duplicates. The loop ends only once an unseen password turns up,
-			' and it checks for cancellation only after that.
+			' the batch holds no duplicates. The loop ends once an unseen password turns up or a
+			' cancellation is pending. xGen reads and writes the form's controls, so it runs on the
+			' UI thread.
 			Do
 				k = 0
-				tmp01 = xGen(InputBox0.Text)
+				tmp01 = Invoke(New Func(Of String)(Function() xGen(InputBox0.Text)))
 				For i = 0 To (ListBox1.Items.Count - 1)
 					If ListBox1.Items(i) = tmp01 Then
 						k += 1
 					End If
 				Next
-			Loop Until k = 0
+			Loop Until k = 0 Or BackgroundWorker1.CancellationPending
 
 			' Cancellation is checked before the new item is added, so a cancelled batch keeps
 			' every item added before it.
@@ -462,6 +463,15 @@ Partial Public Class Form1
 #Region "Complete Generate"
 		If e.Error IsNot Nothing Then
 			Label1.Text = "An error has occured" + e.Error.Message
+			Ready2 = True
+			CancelButton1.Enabled = False
+			GroupBox1.Enabled = True
+			GroupBox2.Enabled = True
+			GroupBox3.Enabled = True
+			GroupBox4.Enabled = True
+			MenuStrip1.Enabled = True
+			ToolButton1.Enabled = True
+			Label0a.Visible = False
 		ElseIf e.Cancelled Then
 			' A cancelled batch restores the controls but is not exported.
 			Ready2 = True
@@ -472,6 +482,7 @@ Partial Public Class Form1
 			GroupBox4.Enabled = True
 			MenuStrip1.Enabled = True
 			ToolButton1.Enabled = True
+			Label0a.Visible = False
 		Else
 			Dim Result As Integer = CInt(e.Result)
 			xExport()
@@ -504,6 +515,9 @@ Partial Public Class Form1
 						sw.WriteLine(ListBox1.Items(i))
 					Next
 				End Using
+				Label0b.Visible = True
+				Label0b.Text = "Complete..."
+				Label0b.ForeColor = Drawing.Color.LimeGreen
 			Catch ex As Exception
 				Call MsgBox("An error has occured.")
 				Ready2 = True
@@ -526,9 +540,6 @@ Partial Public Class Form1
 				GroupBox4.Enabled = True
 				MenuStrip1.Enabled = True
 				ToolButton1.Enabled = True
-				Label0b.Visible = True
-				Label0b.Text = "Complete..."
-				Label0b.ForeColor = Drawing.Color.LimeGreen
 				LabelT1.Enabled = True
 				Label0a.Visible = False
 			End Try

@@ -93,7 +93,7 @@ Module Behind
                          Done.Set()
                      End Try
                  End Sub)
-        Done.Wait()
+        If Not Done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The UI thread hangs.")
         If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
     End Sub
 

@@ -42,6 +42,22 @@ Public Class KeyTests
             For i As Integer = 1 To 30
                 Assert.Matches("^[a-z]", CallPrivate(f, "xGen", f.InputBox0.Text))
             Next
+
+            ' A click before the timers have caught up with a change: a length of "- Choose
+            ' one -", or numbers alone once InputT1 has ticked but not OptionT1.
+            f.CheckBox9.Checked = False
+            f.ComboBox1.SelectedIndex = 0
+            f.GenButton1.PerformClick()
+            Assert.Equal("", f.PassBox1.Text)
+            f.CheckBox9.Checked = True
+            f.ComboBox1.SelectedItem = "4"
+            f.CheckBox1.Checked = False
+            f.CheckBox4.Checked = False
+            f.CheckBox3.Checked = True
+            CallPrivate(f, "InputT1_Tick", Nothing, Nothing)
+            Assert.Matches("^[0-9]{10}$", CallPrivate(f, "xGen", f.InputBox0.Text))
+            f.CheckBox10.Checked = False
+            Assert.Matches("^[0-9]{10}$", CallPrivate(f, "xGen", f.InputBox0.Text))
         End Sub)
     End Sub
 
@@ -130,8 +146,14 @@ Public Class KeyTests
                                                Dialog.ActiveControl.Text = File
                                                CType(Dialog.AcceptButton, Button).PerformClick()
                                            End Sub)
-            f.ToolButton2.PerformClick()
-            Pump(30000, Function() f.Label0b.Visible)
+            ' As under a debugger, a control used from the worker's thread throws.
+            Control.CheckForIllegalCrossThreadCalls = True
+            Try
+                f.ToolButton2.PerformClick()
+                Pump(30000, Function() f.Label0b.Visible)
+            Finally
+                Control.CheckForIllegalCrossThreadCalls = False
+            End Try
             Answer.Dispose()
 
             Assert.Equal("Complete...", f.Label0b.Text)
@@ -170,6 +192,18 @@ Public Class KeyTests
             Pump(100)
             Assert.True(Answer.Enabled)
             Assert.True(f.GroupBox1.Enabled And f.MenuStrip1.Enabled And Not f.CancelButton1.Enabled)
+
+            ' A batch started before the timers have seen "- Choose one -" makes the same empty
+            ' key over and over; Cancel still stops it.
+            f.SetsBox1.Text = "5"
+            Pump(600)
+            f.ComboBox1.SelectedIndex = 0
+            f.ToolButton2.PerformClick()
+            Pump(300)
+            f.CancelButton1.PerformClick()
+            Pump(10000, Function() Not f.BackgroundWorker1.IsBusy)
+            Assert.False(f.BackgroundWorker1.IsBusy)
+            f.ComboBox1.SelectedItem = "4"
             Answer.Dispose()
 
             ' A stored folder that does not exist: the Save dialog opens in AppData; closing it
