@@ -84,8 +84,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         TimerO.Enabled = False
-        For Rvl As Integer = 100 To 20 Step -5
-            Me.Opacity = Rvl / 100
+        For Percent As Integer = 100 To 20 Step -5
+            Me.Opacity = Percent / 100
             Refresh()
             Threading.Thread.Sleep(5)
         Next
@@ -100,15 +100,15 @@ Partial Public Class Form1
     ''' other failure, such as a missing node, is caught silently and nothing is saved.
     ''' </summary>
     Private Sub Form1_ResizeEnd(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
-        Dim apples As New Xml.XmlDocument
+        Dim XmlDoc As New Xml.XmlDocument
         Try
-            apples.Load(settingsxml0)
-            Dim researcheLH2 As Xml.XmlNode = apples.SelectSingleNode("Data/WinWidth")
-            Dim researcheLH3 As Xml.XmlNode = apples.SelectSingleNode("Data/WinHeight")
-            researcheLH2.InnerText = Me.Width
-            researcheLH3.InnerText = Me.Height
-            apples.Save(settingsxml0)
-        Catch ex3 As FileNotFoundException
+            XmlDoc.Load(settingsxml0)
+            Dim WidthNode As Xml.XmlNode = XmlDoc.SelectSingleNode("Data/WinWidth")
+            Dim HeightNode As Xml.XmlNode = XmlDoc.SelectSingleNode("Data/WinHeight")
+            WidthNode.InnerText = Me.Width
+            HeightNode.InnerText = Me.Height
+            XmlDoc.Save(settingsxml0)
+        Catch ex As FileNotFoundException
             MsgBox("Application has encountered an error in reading its file")
         Catch ex As Exception
         Finally
@@ -120,25 +120,25 @@ Partial Public Class Form1
     ''' file.
     ''' </summary>
     Private Sub Form1_Move(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Move
-        Dim apples As New Xml.XmlDocument
+        Dim XmlDoc As New Xml.XmlDocument
         Try
-            apples.Load(settingsxml0)
-            Dim researcheLH2 As Xml.XmlNode = apples.SelectSingleNode("Data/WinLeft")
-            Dim researcheLH3 As Xml.XmlNode = apples.SelectSingleNode("Data/WinTop")
+            XmlDoc.Load(settingsxml0)
+            Dim LeftNode As Xml.XmlNode = XmlDoc.SelectSingleNode("Data/WinLeft")
+            Dim TopNode As Xml.XmlNode = XmlDoc.SelectSingleNode("Data/WinTop")
             ' If either coordinate is out of range, both are stored as 360,240. For example, Left
             ' = -10 with Top = 500 saves 360,240, so the next launch opens on screen.
             If Me.Left < 0 Or Me.Top < 0 Then
-                researcheLH2.InnerText = "360"
-                researcheLH3.InnerText = "240"
+                LeftNode.InnerText = "360"
+                TopNode.InnerText = "240"
             ElseIf Me.Left > 2560 Or Me.Top > 1920 Then
-                researcheLH2.InnerText = "360"
-                researcheLH3.InnerText = "240"
+                LeftNode.InnerText = "360"
+                TopNode.InnerText = "240"
             Else
-                researcheLH2.InnerText = Me.Left
-                researcheLH3.InnerText = Me.Top
+                LeftNode.InnerText = Me.Left
+                TopNode.InnerText = Me.Top
             End If
-            apples.Save(settingsxml0)
-        Catch ex3 As FileNotFoundException
+            XmlDoc.Save(settingsxml0)
+        Catch ex As FileNotFoundException
             MsgBox("Application has encountered an error in reading its file")
         Catch ex As Exception
         Finally
@@ -153,12 +153,12 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub QuitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         TimerO.Enabled = False
         ' 101 steps from 1.0 down to 0. Sleep(0) only yields the time slice, so the fade speed
         ' depends on how fast the form repaints.
-        For Rvl As Integer = 100 To 0 Step -1
-            Me.Opacity = Rvl / 100
+        For Percent As Integer = 100 To 0 Step -1
+            Me.Opacity = Percent / 100
             Refresh()
             Threading.Thread.Sleep(0)
         Next
