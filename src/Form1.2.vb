@@ -51,13 +51,13 @@ Partial Public Class Form1
         CreateSettings()
         Me.Text = AppTitle
 
-        ' ReadSettings fills set0a, set0b and set003, which the lines below depend on.
-        Call B02_Read.ReadSettings()     'Retrieval of last information
+        ' ReadSettings fills WinLeft, WinTop and set003, which the lines below depend on.
+        Call StoredSettings.ReadSettings()     'Retrieval of last information
 
         ' Changing Left or Top raises Move, so loading a position also writes it back to the
         ' settings file, clamped as Form1_Move does.
-        Me.Left = set0a                  '          Place form window in relation to screen
-        Me.Top = set0b                   '          -- same --
+        Me.Left = WinLeft                      '          Place form window in relation to screen
+        Me.Top = WinTop                        '          -- same --
 
         ' An empty value or "0" means no folder is stored, so the Desktop is used instead.
         If set003 = "" Or set003 = "0" Then

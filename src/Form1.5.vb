@@ -314,7 +314,7 @@ Partial Public Class Form1
 
 	Private Function xFormat(ByVal num As Double) As String
 		Dim result As String = ""
-		result = String.Format("{0:" + B02_Read.set011 + "#,##0}", num)
+		result = String.Format("{0:" + StoredSettings.set011 + "#,##0}", num)
 		Return result
 	End Function
 
@@ -336,7 +336,7 @@ Partial Public Class Form1
 		' The batch is blocked only when Num1 exceeds the pool size and set005 is "1". Otherwise
 		' the warning image stays hidden.
 		If Num1 > CInt(MaxBox1.Text) Then
-			If B02_Read.set005 = "1" Then
+			If StoredSettings.set005 = "1" Then
 				Rd2 = "0"
 				ValidPBox1.Visible = True
 			Else
@@ -493,7 +493,7 @@ Partial Public Class Form1
 	Sub xExport()
 #Region "Export Generated Text to a File"
 		Dim xDir As String
-		xDir = B02_Read.set003
+		xDir = StoredSettings.set003
 		' Falls back to the user's AppData folder when the configured folder does not exist.
 		If Not (Directory.Exists(xDir)) Then
 			xDir = Path.GetFullPath(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData))

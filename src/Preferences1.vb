@@ -5,9 +5,9 @@
 Public Class Preferences1
 
     Private Sub Preferences1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        WebCheckBox1.Checked = (B02_Read.set001 = "1")
-        FolderBox1.Text = B02_Read.set003
-        BlockCheckBox1.Checked = (B02_Read.set005 = "1")
+        WebCheckBox1.Checked = (StoredSettings.set001 = "1")
+        FolderBox1.Text = StoredSettings.set003
+        BlockCheckBox1.Checked = (StoredSettings.set005 = "1")
     End Sub
 
     Private Sub BrowseButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton1.Click
@@ -18,26 +18,26 @@ Public Class Preferences1
     End Sub
 
     ''' <summary>
-    ''' Writes the settings into the file and into B02_Read, so they take effect at once.
+    ''' Writes the settings into the file and into StoredSettings, so they take effect at once.
     ''' </summary>
     Private Sub SaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton1.Click
         If WebCheckBox1.Checked = True Then
-            B02_Read.set001 = "1"
+            StoredSettings.set001 = "1"
         Else
-            B02_Read.set001 = "0"
+            StoredSettings.set001 = "0"
         End If
-        B02_Read.set003 = FolderBox1.Text
+        StoredSettings.set003 = FolderBox1.Text
         If BlockCheckBox1.Checked = True Then
-            B02_Read.set005 = "1"
+            StoredSettings.set005 = "1"
         Else
-            B02_Read.set005 = "0"
+            StoredSettings.set005 = "0"
         End If
 
         Dim XmlDoc As Xml.XmlDocument = New Xml.XmlDocument
         XmlDoc.Load(Form1.settingsxml0)
-        XmlDoc.SelectSingleNode("Data/set001").InnerText = B02_Read.set001
-        XmlDoc.SelectSingleNode("Data/set003").InnerText = B02_Read.set003
-        XmlDoc.SelectSingleNode("Data/set005").InnerText = B02_Read.set005
+        XmlDoc.SelectSingleNode("Data/set001").InnerText = StoredSettings.set001
+        XmlDoc.SelectSingleNode("Data/set003").InnerText = StoredSettings.set003
+        XmlDoc.SelectSingleNode("Data/set005").InnerText = StoredSettings.set005
         XmlDoc.Save(Form1.settingsxml0)
         Me.Close()
     End Sub

@@ -2,9 +2,10 @@
 
 ''' <summary>
 ''' Test helpers. WithForm1 starts Form1 behind its trial check: the default instance, which
-''' My.Application makes the main form and Preferences1, Startup1 and B02_Read refer to. Its Load
-''' and FormClosed handlers end the program, so they are taken off, and the steps that Form1_Load
-''' takes after the check run in their place. AppData points at a temporary folder of the tests'.
+''' My.Application makes the main form and Preferences1, Startup1 and StoredSettings refer to. Its
+''' Load and FormClosed handlers end the program, so they are taken off, and the steps that
+''' Form1_Load takes after the check run in their place. AppData points at a temporary folder of
+''' the tests'.
 ''' </summary>
 Module Behind
 
@@ -47,11 +48,11 @@ Module Behind
         IO.Directory.CreateDirectory(AppData & "\" & f.CompanyFolder & "\" & f.AppFolder)
         f.CreateSettings()
         f.Text = f.AppTitle
-        eDiceDE.B02_Read.ReadSettings()
-        f.Left = eDiceDE.B02_Read.set0a
-        f.Top = eDiceDE.B02_Read.set0b
-        If eDiceDE.B02_Read.set003 = "" Or eDiceDE.B02_Read.set003 = "0" Then
-            eDiceDE.B02_Read.set003 = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
+        eDiceDE.StoredSettings.ReadSettings()
+        f.Left = eDiceDE.StoredSettings.WinLeft
+        f.Top = eDiceDE.StoredSettings.WinTop
+        If eDiceDE.StoredSettings.set003 = "" Or eDiceDE.StoredSettings.set003 = "0" Then
+            eDiceDE.StoredSettings.set003 = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         End If
         f.ControlsOver()
         f.ComboBox1.SelectedIndex = 0

@@ -107,7 +107,7 @@ Public Class KeyTests
             Assert.True(f.ValidPBox1.Visible)
             Assert.False(f.ToolButton2.Enabled)
 
-            eDiceDE.B02_Read.set005 = "0"
+            eDiceDE.StoredSettings.set005 = "0"
             Pump(600)
             Assert.False(f.ValidPBox1.Visible)
             Assert.True(f.ToolButton2.Enabled)
@@ -137,7 +137,7 @@ Public Class KeyTests
         WithForm1(Sub(f, AppData)
             Dim File As String = IO.Path.Combine(AppData, "keys.txt")
             Dim Folder As String = Nothing
-            eDiceDE.B02_Read.set003 = AppData & "/.."
+            eDiceDE.StoredSettings.set003 = AppData & "/.."
             Choose(f, {f.CheckBox5, f.CheckBox6}, "3", "3")
             f.SetsBox1.Text = "50"
             Pump(600)
@@ -209,7 +209,7 @@ Public Class KeyTests
             ' A stored folder that does not exist: the Save dialog opens in AppData; closing it
             ' saves nothing.
             Dim Folder As String = Nothing
-            eDiceDE.B02_Read.set003 = IO.Path.Combine(AppData, "gone")
+            eDiceDE.StoredSettings.set003 = IO.Path.Combine(AppData, "gone")
             Answer = OnDialog(Sub(Dialog)
                                   Folder = Owner(Dialog).InitialDirectory
                                   Dialog.Close()

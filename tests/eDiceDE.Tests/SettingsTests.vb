@@ -18,7 +18,7 @@ Public Class SettingsTests
             Assert.Equal("1", Setting(File, "set005"))
             Assert.Equal("", Setting(File, "set011"))
             Assert.Equal(New Drawing.Point(360, 240), f.Location)
-            Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), eDiceDE.B02_Read.set003)
+            Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), eDiceDE.StoredSettings.set003)
         End Sub)
 
         Dim XmlDoc As New Xml.XmlDocument
@@ -34,10 +34,10 @@ Public Class SettingsTests
         WithForm1(Sub(f, Temp)
             Assert.Equal("1", Setting(File, "set001"))
             Assert.Equal(New Drawing.Point(100, 120), f.Location)
-            Assert.Equal("1", eDiceDE.B02_Read.set001)
-            Assert.Equal(AppData, eDiceDE.B02_Read.set003)
-            Assert.Equal("0", eDiceDE.B02_Read.set005)
-            Assert.Equal("$", eDiceDE.B02_Read.set011)
+            Assert.Equal("1", eDiceDE.StoredSettings.set001)
+            Assert.Equal(AppData, eDiceDE.StoredSettings.set003)
+            Assert.Equal("0", eDiceDE.StoredSettings.set005)
+            Assert.Equal("$", eDiceDE.StoredSettings.set011)
         End Sub, AppData)
     End Sub
 

@@ -7,7 +7,7 @@ Public Class WindowTests
             Dim p As eDiceDE.Preferences1 = Global.eDiceDE.My.MyProject.Forms.Preferences1
             Assert.True(p.Visible)
             Assert.False(f.Enabled)
-            Assert.Equal(eDiceDE.B02_Read.set003, p.FolderBox1.Text)
+            Assert.Equal(eDiceDE.StoredSettings.set003, p.FolderBox1.Text)
 
             p.WebCheckBox1.Checked = True
             p.FolderBox1.Text = AppData
@@ -17,9 +17,9 @@ Public Class WindowTests
             Assert.Equal("1", Setting(f.settingsxml0, "set001"))
             Assert.Equal(AppData, Setting(f.settingsxml0, "set003"))
             Assert.Equal("0", Setting(f.settingsxml0, "set005"))
-            Assert.Equal("1", eDiceDE.B02_Read.set001)
-            Assert.Equal(AppData, eDiceDE.B02_Read.set003)
-            Assert.Equal("0", eDiceDE.B02_Read.set005)
+            Assert.Equal("1", eDiceDE.StoredSettings.set001)
+            Assert.Equal(AppData, eDiceDE.StoredSettings.set003)
+            Assert.Equal("0", eDiceDE.StoredSettings.set005)
         End Sub)
     End Sub
 

@@ -1,11 +1,11 @@
 ''' <summary>
 ''' Holds the settings read from the XML file at Form1.settingsxml0: the stored window position
-''' (set0a, set0b) and the settings set001, set003, set005 and set011.
+''' (WinLeft, WinTop) and the settings set001, set003, set005 and set011.
 ''' </summary>
-Module B02_Read
+Module StoredSettings
 
-    Public set0a As String
-    Public set0b As String
+    Public WinLeft As String
+    Public WinTop As String
     Public set001 As String
     Public set003 As String
     Public set005 As String
@@ -14,8 +14,8 @@ Module B02_Read
     Public Sub ReadSettings()
         Dim XmlDoc As Xml.XmlDocument = New Xml.XmlDocument
         XmlDoc.Load(Form1.settingsxml0)
-        set0a = XmlDoc.SelectSingleNode("Data/WinLeft").InnerText
-        set0b = XmlDoc.SelectSingleNode("Data/WinTop").InnerText
+        WinLeft = XmlDoc.SelectSingleNode("Data/WinLeft").InnerText
+        WinTop = XmlDoc.SelectSingleNode("Data/WinTop").InnerText
         set001 = XmlDoc.SelectSingleNode("Data/set001").InnerText
         set003 = XmlDoc.SelectSingleNode("Data/set003").InnerText
         set005 = XmlDoc.SelectSingleNode("Data/set005").InnerText
