@@ -274,8 +274,6 @@ Partial Public Class Form1
     ''' Show. If positioning throws, the window therefore stays disabled.
     ''' </summary>
     Private Sub ToolButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolButton1.Click, Label30.Click
-        '================================================================== Preference form opening process 5
-
         Try
             Dim XmlDoc As Xml.XmlDocument = New Xml.XmlDocument
             XmlDoc.Load(settingsxml0)
