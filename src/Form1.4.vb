@@ -212,9 +212,9 @@ Partial Public Class Form1
             RepFor = NumBox1.Text
             RepLen = NumBox2.Text
 
-            Dim CBarber As String
+            Dim GroupBuffer As String
 
-            CBarber = ""
+            GroupBuffer = ""
 
             Dim ii As Integer
 
@@ -228,13 +228,13 @@ Partial Public Class Form1
                 If ii <> (RepFor - 1) Then
                     ' Mid is 1-based, so group ii starts at 1 + ii * RepLen. With RepLen 4 the
                     ' starts are 1, 5, 9. A negative RepLen throws here.
-                    CBarber = CBarber + Mid(rndBuffer, 1 + (ii * RepLen), RepLen) + SeparateBox1.Text
+                    GroupBuffer = GroupBuffer + Mid(rndBuffer, 1 + (ii * RepLen), RepLen) + SeparateBox1.Text
                 Else
-                    CBarber = CBarber + Mid(rndBuffer, 1 + (ii * RepLen), RepLen)
+                    GroupBuffer = GroupBuffer + Mid(rndBuffer, 1 + (ii * RepLen), RepLen)
                 End If
             Next ii
 
-            SepBuffer = CBarber
+            SepBuffer = GroupBuffer
 
         End If
 

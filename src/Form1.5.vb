@@ -160,10 +160,10 @@ Partial Public Class Form1
 				' TestT1 treats 0 as not ready.
 				Num1 = CInt(NumBox1.Text) * CInt(NumBox2.Text)
 			Else
-				Num1 = CInt(0)
+				Num1 = 0
 			End If
 		Catch ex As Exception
-			Num1 = CInt(0)
+			Num1 = 0
 		End Try
 	End Sub
 
@@ -175,10 +175,10 @@ Partial Public Class Form1
 			If (ComboBox1.SelectedIndex() >= 1) And (ComboBox2.SelectedIndex() >= 1) Then
 				Num1 = CInt(NumBox1.Text) * CInt(NumBox2.Text)
 			Else
-				Num1 = CInt(0)
+				Num1 = 0
 			End If
 		Catch ex As Exception
-			Num1 = CInt(0)
+			Num1 = 0
 		End Try
 	End Sub
 
@@ -222,10 +222,10 @@ Partial Public Class Form1
 				End If
 				Set1 = HScrollBar1.Value
 			Else
-				Set1 = CInt(0)
+				Set1 = 0
 			End If
 		Catch ex As Exception
-			Set1 = CInt(0)
+			Set1 = 0
 		End Try
 
 #End Region
@@ -240,13 +240,6 @@ Partial Public Class Form1
 
 	Private Sub TestT1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestT1.Tick
 #Region "Check the Ready of each Setting"
-		Dim str01 As String
-		Dim str02 As String
-		Dim str03 As String
-		str01 = "."
-		str02 = "/"
-		str03 = ","
-
 		Dim Rd0 As Integer
 		If (CheckBox1.Checked = True) Or
 		   (CheckBox2.Checked = True) Or
@@ -296,7 +289,7 @@ Partial Public Class Form1
 
 		' LenBox1 turns dark red when Num1 exceeds the pool size in MaxBox1.
 		If Num1 > CInt(MaxBox1.Text) Then
-			LenBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(&HC0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+			LenBox1.BackColor = System.Drawing.Color.FromArgb(&HC0, 0, 0)
 		Else
 			LenBox1.BackColor = System.Drawing.Color.White
 		End If
@@ -313,9 +306,7 @@ Partial Public Class Form1
 	End Sub
 
 	Private Function xFormat(ByVal num As Double) As String
-		Dim result As String = ""
-		result = String.Format("{0:" + StoredSettings.set011 + "#,##0}", num)
-		Return result
+		Return String.Format("{0:" + StoredSettings.set011 + "#,##0}", num)
 	End Function
 
 	Private Sub GenT1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenT1.Tick
@@ -337,14 +328,14 @@ Partial Public Class Form1
 		' the warning image stays hidden.
 		If Num1 > CInt(MaxBox1.Text) Then
 			If StoredSettings.set005 = "1" Then
-				Rd2 = "0"
+				Rd2 = 0
 				ValidPBox1.Visible = True
 			Else
-				Rd2 = "1"
+				Rd2 = 1
 				ValidPBox1.Visible = False
 			End If
 		Else
-			Rd2 = "1"
+			Rd2 = 1
 			ValidPBox1.Visible = False
 		End If
 		If Rd0 = 1 And Rd1 = 1 And Rd2 = 1 Then
@@ -374,7 +365,7 @@ Partial Public Class Form1
 		ListBox1.Items.Clear()
 
 		' A single password is made on the UI thread without the worker and is not exported.
-		If Set1 = CInt(1) Then
+		If Set1 = 1 Then
 			ListBox1.Items.Add(xGen(InputBox0.Text))
 			Ready2 = True
 
@@ -399,20 +390,20 @@ Partial Public Class Form1
 #Region "Do Generate"
 		Dim j As Integer
 		Dim k As Integer
-		Dim tmp01 As String
+		Dim NewKey As String
 		Dim i As Integer
 
 		For j = 1 To Set1
-			tmp01 = ""
+			NewKey = ""
 			' Each pass calls xGen again until the result matches no item already in ListBox1, so
 			' the batch holds no duplicates. The loop ends once an unseen password turns up or a
 			' cancellation is pending. xGen reads and writes the form's controls, so it runs on the
 			' UI thread.
 			Do
 				k = 0
-				tmp01 = Invoke(New Func(Of String)(Function() xGen(InputBox0.Text)))
+				NewKey = Invoke(New Func(Of String)(Function() xGen(InputBox0.Text)))
 				For i = 0 To (ListBox1.Items.Count - 1)
-					If ListBox1.Items(i) = tmp01 Then
+					If ListBox1.Items(i) = NewKey Then
 						k += 1
 					End If
 				Next
@@ -425,7 +416,7 @@ Partial Public Class Form1
 				Exit Sub
 			End If
 
-			AddListBoxItem(tmp01)
+			AddListBoxItem(NewKey)
 			' "/" divides as Double before the Integer conversion. For example, with Set1 = 3, j =
 			' 1 reports 33 and j = 3 reports 100.
 			BackgroundWorker1.ReportProgress(j / Set1 * 100)
@@ -484,7 +475,6 @@ Partial Public Class Form1
 			ToolButton1.Enabled = True
 			Label0a.Visible = False
 		Else
-			Dim Result As Integer = CInt(e.Result)
 			xExport()
 		End If
 #End Region
