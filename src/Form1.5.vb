@@ -452,19 +452,11 @@ Partial Public Class Form1
 
 	Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 #Region "Complete Generate"
-		If e.Error IsNot Nothing Then
-			Label1.Text = "An error has occured" + e.Error.Message
-			Ready2 = True
-			CancelButton1.Enabled = False
-			GroupBox1.Enabled = True
-			GroupBox2.Enabled = True
-			GroupBox3.Enabled = True
-			GroupBox4.Enabled = True
-			MenuStrip1.Enabled = True
-			ToolButton1.Enabled = True
-			Label0a.Visible = False
-		ElseIf e.Cancelled Then
-			' A cancelled batch restores the controls but is not exported.
+		If e.Error IsNot Nothing Or e.Cancelled Then
+			If e.Error IsNot Nothing Then
+				Label1.Text = "An error has occured" + e.Error.Message
+			End If
+			' A failed or cancelled batch restores the controls but is not exported.
 			Ready2 = True
 			CancelButton1.Enabled = False
 			GroupBox1.Enabled = True
